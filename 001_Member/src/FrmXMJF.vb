@@ -30,6 +30,7 @@ Public Partial Class FrmXMJF
         Dim x As Integer
         tvInfo.Nodes.Clear()
         SQL = "Select * from D02 order by 科目号"
+        dt = db.PutInfo(SQL)
         ' Add returns the new node's index, 0 after Clear, so the bar spans one step per row of
         ' dt.
         y = tvInfo.Nodes.Add(db.PutInfo(SQL, "KM"))
@@ -89,7 +90,7 @@ Public Partial Class FrmXMJF
             ' The four-character code names a column of A01, so it is bracketed rather than
             ' quoted.
             x = QuoteName(Mid(tvInfo.SelectedNode.Text, 1, 4))
-            y = Replace(Tools.Text, "'", "''") & "'"
+            y = Replace(tstPY.Text, "'", "''") & "'"
             SQL = "Select 状态,姓名,部门 + ' , ' + 岗位 as 职位," & x & " as 科目 from A01 " & _
                             "Where " & x & " like '" & y & " order by 部门 + 岗位 + 姓名"
             dv = db.Query(SQL)
@@ -116,9 +117,9 @@ Public Partial Class FrmXMJF
             If dgvInfo.Rows.Item(I).Cells(0).Value = True Then
                 ' Runs only for ticked rows whose name does not already hold this value; every A01
                 ' row with that name is updated.
-                SQL = "Select " & QuoteName(Mid(tvInfo.SelectedNode.Text, 1, 4)) & " from a01 where 姓名='" & Replace(dgvInfo.Rows.Item(I).Cells(1).Value & "", "'", "''") & "' and " & QuoteName(Mid(tvInfo.SelectedNode.Text, 1, 4)) & "='" & Replace(Tools.Text, "'", "''") & "'"
+                SQL = "Select " & QuoteName(Mid(tvInfo.SelectedNode.Text, 1, 4)) & " from a01 where 姓名='" & Replace(dgvInfo.Rows.Item(I).Cells(1).Value & "", "'", "''") & "' and " & QuoteName(Mid(tvInfo.SelectedNode.Text, 1, 4)) & "='" & Replace(tstPY.Text, "'", "''") & "'"
                 If db.PutInfo(SQL).Rows.Count = 0 Then
-                    SQL = "Update a01 set " & QuoteName(Mid(tvInfo.SelectedNode.Text, 1, 4)) & "='" & Replace(Tools.Text, "'", "''") & "' where 姓名='" & Replace(dgvInfo.Rows.Item(I).Cells(1).Value & "", "'", "''") & "'"
+                    SQL = "Update a01 set " & QuoteName(Mid(tvInfo.SelectedNode.Text, 1, 4)) & "='" & Replace(tstPY.Text, "'", "''") & "' where 姓名='" & Replace(dgvInfo.Rows.Item(I).Cells(1).Value & "", "'", "''") & "'"
                     db.Operate(SQL)
                 End If
             End If
@@ -146,8 +147,39 @@ Public Partial Class FrmXMJF
         Me.Close()
     End Sub
 
-    Private Sub RefreshInfo_Handler(sender As System.Object, e As System.EventArgs)
+    Private Sub RefreshInfo_Handler(sender As System.Object, e As System.EventArgs) Handles tsbSX.Click
         RefreshInfo()
+    End Sub
+
+    Private Sub RefreshInfo()
+        SetInfo()
+        SetKM()
+    End Sub
+
+    Private Sub FrmXMJF_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        db = New Database
+        RefreshInfo()
+    End Sub
+
+    Private Sub tvInfo_AfterSelect(sender As System.Object, e As System.EventArgs) Handles tvInfo.AfterSelect, tsbFind.Click
+        SetDetail()
+    End Sub
+
+    Private Sub tvInfo_NodeMouseDoubleClick(sender As System.Object, e As System.EventArgs) Handles tvInfo.NodeMouseDoubleClick
+        EditInfo()
+    End Sub
+
+    Private Sub tsbAll_Click(sender As System.Object, e As System.EventArgs) Handles tsbAll.Click, tsbClear.Click
+        dgvInfo.EndEdit()
+        For Each row As DataGridViewRow In dgvInfo.Rows
+            row.Cells(0).Value = sender Is tsbAll
+        Next
+    End Sub
+
+    Private Sub tsbSet_Click(sender As System.Object, e As System.EventArgs) Handles tsbSet.Click
+        ' A tick still being edited counts too.
+        dgvInfo.EndEdit()
+        PutInfo()
     End Sub
 
     Private Shared Function QuoteName(ByVal name As String) As String

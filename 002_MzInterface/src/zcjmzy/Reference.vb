@@ -42,12 +42,16 @@ Namespace zcjmzy
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            ' The endpoint comes from application settings.
+            ' The address is read from application settings and assigned through this class's Url
+            ' property, so the credential rules in the setter apply from the start.
             Me.Url = Global.MzInterface.My.MySettings.Default.MzInterface_zcjmzy_SettleAccountsServiceImplService
             ' A localhost endpoint on port 1024 or above gets the current Windows credentials by
             ' default.
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 Me.UseDefaultCredentials = true
+                ' Has to come after the line above, since that setter marks the value as the
+                ' caller's choice; clearing the mark lets the Url setter withdraw the credentials
+                ' if the address later moves off the local server.
                 Me.useDefaultCredentialsSetExplicitly = false
             Else
                 ' A non-local start counts as explicit, so later Url changes never touch
@@ -72,6 +76,8 @@ Namespace zcjmzy
                 If (((Me.IsLocalFileSystemWebService(MyBase.Url) = true)  _
                             AndAlso (Me.useDefaultCredentialsSetExplicitly = false))  _
                             AndAlso (Me.IsLocalFileSystemWebService(value) = false)) Then
+                    ' The base property is written directly so the flag stays false; going through
+                    ' this class's property would mark the setting as the caller's choice.
                     MyBase.UseDefaultCredentials = false
                 End If
                 ' Assigned last, because the check above needs the previous value.
@@ -331,6 +337,30 @@ Namespace zcjmzy
     End Class
     
     '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub authValidateCompletedEventHandler(ByVal sender As Object, ByVal e As authValidateCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub correctDocumentCompletedEventHandler(ByVal sender As Object, ByVal e As correctDocumentCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub preSettleAccountsCompletedEventHandler(ByVal sender As Object, ByVal e As preSettleAccountsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub printDocumentCompletedEventHandler(ByVal sender As Object, ByVal e As printDocumentCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub toSettleAccountsCompletedEventHandler(ByVal sender As Object, ByVal e As toSettleAccountsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0")>  _
+    Public Delegate Sub undoDocumentCompletedEventHandler(ByVal sender As Object, ByVal e As undoDocumentCompletedEventArgs)
+    
+    '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -354,6 +384,7 @@ Namespace zcjmzy
                 ' Must run first: on failure or cancellation it throws, and results may be
                 ' Nothing.
                 Me.RaiseExceptionIfNecessary
+                ' Reached only after success; a reply without a value gives Nothing.
                 Return CType(Me.results(0),String)
             End Get
         End Property
