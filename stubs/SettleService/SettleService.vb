@@ -28,7 +28,7 @@ Module SettleService
                     New XElement("return", context.Request.Url.AbsolutePath.Trim("/"c) & " " & operation & ": " & request.Element("xml_arg").Value))
                 context.Response.StatusCode = 200
             Catch ex As Exception
-                reply = New XElement(Soap + "Fault", New XElement("faultcode", "soap:Client"), New XElement("faultstring", "Unreadable request: " & ex.Message))
+                reply = New XElement(Soap + "Fault", New XElement("faultcode", "soap:Client"), New XElement("faultstring", "Unreadable request: " & ex.Message), New XElement("detail"))
                 context.Response.StatusCode = 500
             End Try
             Dim body As Byte() = Text.Encoding.UTF8.GetBytes(New XElement(Soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", Soap), New XElement(Soap + "Body", reply)).ToString())
