@@ -34,11 +34,11 @@ Public Class Application
 End Class
 
 Public Class Workbooks
-    Inherits List(Of Workbook)
+    Friend Last As Workbook
 
-    Public Overloads Function Add() As Workbook
-        MyBase.Add(New Workbook)
-        Return Me.Last
+    Public Function Add() As Workbook
+        Last = New Workbook
+        Return Last
     End Function
 End Class
 

@@ -13,8 +13,8 @@ Namespace Microsoft.Reporting.WinForms
     End Enum
 
     Public Class ReportParameter
-        Public ReadOnly Name As String
-        Public ReadOnly Value As String
+        Friend ReadOnly Name As String
+        Friend ReadOnly Value As String
 
         Public Sub New(ByVal name As String, ByVal value As String)
             Me.Name = name
