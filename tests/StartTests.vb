@@ -5,8 +5,9 @@ Public Class StartTests
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    timer.Stop()
-                                   opened = Application.OpenForms(0).Name
-                                   Application.OpenForms(0).Close()
+                                   Dim shown = Application.OpenForms.Cast(Of Form).Last()
+                                   opened = shown.Name
+                                   shown.Close()
                                End Sub
         timer.Start()
         Program.Main({"FrmJPSZ"})
