@@ -29,8 +29,9 @@ Public Class FrmSRCX
             MsgBox("天数要是一个整数。", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
+        Dim until As Date = Today.AddDays(days)
         Dim first As Integer = Today.Month * 100 + Today.Day
-        Dim last As Integer = Today.AddDays(days).Month * 100 + Today.AddDays(days).Day
+        Dim last As Integer = until.Month * 100 + until.Day
         If days >= 365 Then last = first - 1
         dv = db.Query("Select 会员卡号, 姓名, 生日, 会员积分 from HYXX where MONTH(生日) * 100 + DAY(生日) >= ? " & If(first <= last, "and", "or") &
                       " MONTH(生日) * 100 + DAY(生日) <= ? order by MONTH(生日), DAY(生日)", first, last)

@@ -25,17 +25,22 @@ Namespace Microsoft.Reporting.WinForms
     Public Class LocalReport
         Public Property ReportEmbeddedResource As String
         Friend ReadOnly Values As New Dictionary(Of String, String)
+        Private loaded As String
+        Private report As XDocument
 
         ''' <summary>
-        ''' The report named by ReportEmbeddedResource, read from the assembly that embeds it.
+        ''' The report named by ReportEmbeddedResource, read once from the assembly that embeds it.
         ''' </summary>
         Friend Function Definition() As XDocument
+            If loaded = ReportEmbeddedResource AndAlso report IsNot Nothing Then Return report
             For Each asm As Assembly In AppDomain.CurrentDomain.GetAssemblies()
                 If asm.IsDynamic Then Continue For
                 Dim s As Stream = asm.GetManifestResourceStream(ReportEmbeddedResource)
                 If s IsNot Nothing Then
                     Using s
-                        Return XDocument.Load(s)
+                        loaded = ReportEmbeddedResource
+                        report = XDocument.Load(s)
+                        Return report
                     End Using
                 End If
             Next
