@@ -60,4 +60,13 @@ Public Class XmjfTests
             Assert.Equal({"会员积分", "会员积分"}, {row("部门"), row("岗位")})
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SubjectDetailAddsOneNodePerSubjectNodeAndEnds()
+        Using form = OpenWithPeople()
+            GetType(FrmXMJF).GetMethod("SetKMMX", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, Nothing)
+            Assert.Equal(6, form.tvInfo.Nodes(0).Nodes.Count)
+            Assert.Equal(form.pgbJD.Maximum, form.pgbJD.Value)
+        End Using
+    End Sub
 End Class

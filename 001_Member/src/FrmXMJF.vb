@@ -60,13 +60,18 @@ Public Partial Class FrmXMJF
         Dim I As Integer
         Dim W As Integer
         Dim Z As Integer
+        Dim N As Integer
         W = pgbJD.Value
         Z = 1
 
         SQL = "Select * from D02 order by 科目号"
         With tvInfo.Nodes(0)
             .Nodes.Add(db.PutInfo(SQL, "KM"))
-            While I <= .Nodes.Count - 1
+            ' Only the nodes there before the loop are walked, so the nodes it adds don't keep it
+            ' going; the bar gets a step for each of them.
+            N = .Nodes.Count - 1
+            pgbJD.Maximum = W + N + 1
+            While I <= N
                 If Mid(.Nodes(I).Text, 5, 2) <> "00" Then
                     pgbJD.Value = W + Z
                     SQL = "Select * from D02 where 科目号='" & Replace(Mid(.Nodes(I).Text, 1, 4), "'", "''") & "' order by 科目号"
@@ -136,8 +141,8 @@ Public Partial Class FrmXMJF
                     OldPY = Mid(.Text, 7)
                     .Text = Mid(tvInfo.SelectedNode.Text, 1, 4) & tstPY.Text & tstPY.Text
                     SQL = "Update d02 set 部门='" & Replace(tstPY.Text, "'", "''") & "', 岗位='" & Replace(tstPY.Text, "'", "''") & "' where 科目号='" & Replace(Mid(tvInfo.SelectedNode.Text, 1, 4), "'", "''") & "'"
+                    db.Operate(SQL)
                 End If
-                db.Operate(SQL)
             End With
         End If
 
