@@ -4,7 +4,7 @@ Public Class FrmPrintMZTC
     Private Sub FrmPrintMZTC_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Dim myDB As New Database
-            Dim myDV As New DataView
+            Dim myDV As DataView
 
             ' Loads the settlement row for the visit number in Database.strZYH. Single quotes are
             ' doubled so the value stays inside the SQL literal. Only rows with zt='0' count, and
