@@ -11,7 +11,7 @@ Imports System.Xml.Serialization
 Namespace zcjm
     
     ''' <summary>
-    ''' Client for a second settlement endpoint with the same six operations. Each takes one XML
+    ''' Client for the zcjm settlement endpoint and its six operations. Each takes one XML
     ''' string and returns one string, either blocking or through an Async method and its Completed
     ''' event.
     ''' </summary>
@@ -47,7 +47,7 @@ Namespace zcjm
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            ' Taken from application settings and routed through the overloaded Url property, so
+            ' Taken from application settings and routed through this class's Url property, so
             ' the credential rules hold even during construction.
             Me.Url = My.MySettings.Default.MzInterface_zcjm_SettleAccountsServiceImplService
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
@@ -65,7 +65,7 @@ Namespace zcjm
             End If
         End Sub
         
-        Public Overloads Property Url() As String
+        Public Shadows Property Url() As String
             Get
                 Return MyBase.Url
             End Get
@@ -73,7 +73,7 @@ Namespace zcjm
                 If (((Me.IsLocalFileSystemWebService(MyBase.Url) = true)  _
                             AndAlso (Me.useDefaultCredentialsSetExplicitly = false))  _
                             AndAlso (Me.IsLocalFileSystemWebService(value) = false)) Then
-                    ' Written to the base property so the automatic state is kept; the overloaded
+                    ' Written to the base property so the automatic state is kept; this class's
                     ' setter would mark it as chosen by the caller.
                     MyBase.UseDefaultCredentials = false
                 End If
@@ -82,7 +82,7 @@ Namespace zcjm
             End Set
         End Property
         
-        Public Overloads Property UseDefaultCredentials() As Boolean
+        Public Shadows Property UseDefaultCredentials() As Boolean
             Get
                 Return MyBase.UseDefaultCredentials
             End Get

@@ -121,7 +121,7 @@ Namespace zcjmzy
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.jaltanex.com/", ResponseNamespace:="http://webservice.jaltanex.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
-        Public Overloads Function toSettleAccounts(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
+        Public Function toSettleAccounts(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' Sends xml_arg as the single RPC parameter. A SOAP fault or transport failure is
             ' thrown from Invoke, not returned.
             Dim results() As Object = Me.Invoke("toSettleAccounts", New Object() {xml_arg})
@@ -162,7 +162,7 @@ Namespace zcjmzy
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.jaltanex.com/", ResponseNamespace:="http://webservice.jaltanex.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
-        Public Overloads Function correctDocument(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
+        Public Function correctDocument(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' Same contract as toSettleAccounts: one XML string in, one string reply out, faults
             ' thrown.
             Dim results() As Object = Me.Invoke("correctDocument", New Object() {xml_arg})
@@ -193,7 +193,7 @@ Namespace zcjmzy
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.jaltanex.com/", ResponseNamespace:="http://webservice.jaltanex.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
-        Public Overloads Function undoDocument(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
+        Public Function undoDocument(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' Same contract as toSettleAccounts.
             Dim results() As Object = Me.Invoke("undoDocument", New Object() {xml_arg})
             Return CType(results(0),String)
@@ -223,7 +223,7 @@ Namespace zcjmzy
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.jaltanex.com/", ResponseNamespace:="http://webservice.jaltanex.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
-        Public Overloads Function printDocument(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
+        Public Function printDocument(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' Same contract as toSettleAccounts.
             Dim results() As Object = Me.Invoke("printDocument", New Object() {xml_arg})
             Return CType(results(0),String)
@@ -253,7 +253,7 @@ Namespace zcjmzy
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.jaltanex.com/", ResponseNamespace:="http://webservice.jaltanex.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
-        Public Overloads Function authValidate(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
+        Public Function authValidate(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' Same contract as toSettleAccounts.
             Dim results() As Object = Me.Invoke("authValidate", New Object() {xml_arg})
             Return CType(results(0),String)
@@ -283,7 +283,7 @@ Namespace zcjmzy
         
         '''<remarks/>
         <System.Web.Services.Protocols.SoapRpcMethodAttribute("", RequestNamespace:="http://webservice.jaltanex.com/", ResponseNamespace:="http://webservice.jaltanex.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal)>  _
-        Public Overloads Function preSettleAccounts(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
+        Public Function preSettleAccounts(ByVal xml_arg As String) As <System.Xml.Serialization.XmlElementAttribute("return")> String
             ' Same contract as toSettleAccounts.
             Dim results() As Object = Me.Invoke("preSettleAccounts", New Object() {xml_arg})
             Return CType(results(0),String)
