@@ -10,6 +10,10 @@ Imports System.Xml.Serialization
 
 Namespace lanmezo
     
+    ''' <summary>
+    ''' Client for the lanmezo settlement endpoint and its six operations: each sends one XML
+    ''' string and returns one string, blocking or through an Async method plus a Completed event.
+    ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -18,9 +22,7 @@ Namespace lanmezo
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
         ''' <summary>
-        ''' Client for a third settlement endpoint with the same six operations: each sends one XML
-        ''' string and returns one string, blocking or through an Async method plus a Completed
-        ''' event. Callbacks for background calls are created on first use and reused afterwards.
+        ''' Callbacks for background calls are created on first use and reused afterwards.
         ''' </summary>
         Private toSettleAccountsOperationCompleted As System.Threading.SendOrPostCallback
         
